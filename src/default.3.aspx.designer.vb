@@ -1,0 +1,4 @@
+Partial Class admin_systemsettings_default
+    Inherits System.Web.UI.Page
+
+End Class
