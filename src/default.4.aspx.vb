@@ -73,12 +73,12 @@ Partial Class admin_systemsettings_default
 
         Dim minPinLength As Integer = 4
 
-        ' CInt throws on non-numeric text. Writing the value back normalises the box, so "06"
-        ' becomes "6". A blank box falls back to 4 and shows it.
-        If ScramblePadMinPinLength.Text <> "" Then
+        ' Writing the value back normalises the box, so "06" becomes "6". A blank box falls back
+        ' to 4 and shows it. Other text is left for ValidateScrambleDetails to refuse.
+        If IsNumeric(ScramblePadMinPinLength.Text) Then
             minPinLength = CInt(ScramblePadMinPinLength.Text)
             ScramblePadMinPinLength.Text = CInt(ScramblePadMinPinLength.Text)
-        Else
+        ElseIf ScramblePadMinPinLength.Text = "" Then
             minPinLength = 4
             ScramblePadMinPinLength.Text = 4
         End If

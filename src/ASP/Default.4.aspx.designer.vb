@@ -2,60 +2,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''RemoteInactivityTimeout control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents RemoteInactivityTimeout As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''APIAllowedIPRanges control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents APIAllowedIPRanges As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''EmergencyAllowedIPRanges control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents EmergencyAllowedIPRanges As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''AllowPreventAuditing control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AllowPreventAuditing As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''ShowAPIToggleAdmins control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ShowAPIToggleAdmins As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AnonAPIAllowed control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AnonAPIAllowed As Global.System.Web.UI.WebControls.RadioButtonList
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control182() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim item As New Global.Telerik.Web.UI.RadComboBoxItem()

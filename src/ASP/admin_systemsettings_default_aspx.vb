@@ -80,7 +80,7 @@ Namespace ASP
         ''' These three wrappers check for Nothing first, so page building and rendering never
         ''' depend on the tracing assembly being installed.
         ''' </summary>
-        Private Sub __PageInspector_SetTraceData(parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If

@@ -8,33 +8,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''SyncADEnabledStatus control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SyncADEnabledStatus As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''SyncADDeleteStatus control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SyncADDeleteStatus As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''ADNoSecurityGroups control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ADNoSecurityGroups As Global.System.Web.UI.WebControls.RadioButtonList
-
     <DebuggerNonUserCode>
     Private Sub __BuildControl__control74(ctrl As ListItemCollection)
         Dim firstItem As ListItem = __BuildControl__control75()

@@ -3,21 +3,6 @@ Namespace ASP
         Inherits Global.admin_systemsettings_default
 
         ''' <summary>
-        ''' Each field is WithEvents, so assigning a control to it in the builders below attaches
-        ''' any handler that declares a Handles clause on that field. The builders assign the field
-        ''' first, before setting any property.
-        ''' </summary>
-        Protected WithEvents Image7 As Global.System.Web.UI.WebControls.Image
-        Protected WithEvents SyncLinkedPasswordDeleteStatus As Global.System.Web.UI.WebControls.RadioButtonList
-        Protected WithEvents ShowSelfDestructPassword As Global.System.Web.UI.WebControls.RadioButtonList
-        Protected WithEvents EnableCompareScreen As Global.System.Web.UI.WebControls.CheckBoxList
-        Protected WithEvents CompareScreenPasswordVisibility As Global.System.Web.UI.WebControls.RadioButtonList
-        Protected WithEvents PreventPersonalGenerator As Global.System.Web.UI.WebControls.RadioButtonList
-        Protected WithEvents PreventGeneratorChange As Global.System.Web.UI.WebControls.RadioButtonList
-        Protected WithEvents Image3 As Global.System.Web.UI.WebControls.Image
-        Protected WithEvents AutoClearClipboard As Global.System.Web.UI.WebControls.TextBox
-
-        ''' <summary>
         ''' The debugger steps over these builders. Breakpoints belong in the page's own handlers
         ''' instead.
         ''' </summary>

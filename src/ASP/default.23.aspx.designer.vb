@@ -9,42 +9,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''NewPasswordListPermissions control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents NewPasswordListPermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''NestedPasswordLists control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents NestedPasswordLists As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AllowMultiplePermissions control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AllowMultiplePermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AllowViewPasswordListPermissions control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AllowViewPasswordListPermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
     <DebuggerNonUserCode>
     Private Function __BuildControl__control875() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                        <br /><br />" & vbCrLf & vbCrLf & "                        <strong>When a new Shared Password List is created, apply the following permission to the user who created the list:</strong>" & vbCrLf & "                        <br />" & vbCrLf & "                        ")

@@ -9,56 +9,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''UseMailboxtoSend control.
-    '''</summary>
-    Protected WithEvents UseMailboxtoSend As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''MailTLS control.
-    '''</summary>
-    Protected WithEvents MailTLS As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''MailboxSettings control.
-    '''</summary>
-    Protected WithEvents MailboxSettings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''Image9 control.
-    '''</summary>
-    Protected WithEvents Image9 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''UserName control.
-    '''</summary>
-    Protected WithEvents UserName As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''Password control.
-    '''</summary>
-    Protected WithEvents Password As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''DomainName control.
-    '''</summary>
-    Protected WithEvents DomainName As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''TestButton control.
-    '''</summary>
-    Protected WithEvents TestButton As Global.System.Web.UI.WebControls.LinkButton
-
-    '''<summary>
-    '''ShowManageFolderPermissions control.
-    '''</summary>
-    Protected WithEvents ShowManageFolderPermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AllowPermissionProp control.
-    '''</summary>
-    Protected WithEvents AllowPermissionProp As Global.System.Web.UI.WebControls.RadioButtonList
-
     ''' <summary>
     ''' DebuggerNonUserCode makes the debugger step over these builder methods by default, so
     ''' breakpoints belong in the page's own event handlers.
