@@ -196,7 +196,7 @@ Partial Class admin_systemsettings_default
 
             Dim allowedAddresses As String
             If AllowedIPRanges.Text <> "" Then
-                For Each allowedAddresses In AllowedIPRanges.Text.Split(Chr(10))
+                For Each allowedAddresses In ReplaceNewlines(AllowedIPRanges.Text, vbLf).Split(Chr(10))
                     If allowedAddresses <> "" Then
                         allowedIPRangeList = allowedIPRangeList & allowedAddresses & ","
                     End If
@@ -207,7 +207,7 @@ Partial Class admin_systemsettings_default
             End If
 
             If APIAllowedIPRanges.Text <> "" Then
-                For Each allowedAddresses In APIAllowedIPRanges.Text.Split(Chr(10))
+                For Each allowedAddresses In ReplaceNewlines(APIAllowedIPRanges.Text, vbLf).Split(Chr(10))
                     If allowedAddresses <> "" Then
                         apiAllowedIPRangeList = apiAllowedIPRangeList & allowedAddresses & ","
                     End If
@@ -217,7 +217,7 @@ Partial Class admin_systemsettings_default
             End If
 
             If EmergencyAllowedIPRanges.Text <> "" Then
-                For Each allowedAddresses In EmergencyAllowedIPRanges.Text.Split(Chr(10))
+                For Each allowedAddresses In ReplaceNewlines(EmergencyAllowedIPRanges.Text, vbLf).Split(Chr(10))
                     If allowedAddresses <> "" Then
                         emergencyAllowedIPRangeList = emergencyAllowedIPRangeList & allowedAddresses & ","
                     End If

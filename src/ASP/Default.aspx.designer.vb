@@ -80,7 +80,7 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 1009
         traceData(4) = True
         Me.__PageInspector_BeginRenderTracing(traceData)
-        Me.WriteUTF8ResourceString(__w, 13763, 1009, True)
+        Me.WriteUTF8ResourceString(__w, 2597, 1616, True)
         traceData = New Object(0) {}
         traceData(0) = __w
         Me.__PageInspector_EndRenderTracing(traceData)
@@ -102,7 +102,7 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 715
         traceData(4) = True
         Me.__PageInspector_BeginRenderTracing(traceData)
-        Me.WriteUTF8ResourceString(__w, 14772, 715, True)
+        Me.WriteUTF8ResourceString(__w, 4213, 316, True)
         traceData = New Object(0) {}
         traceData(0) = __w
         Me.__PageInspector_EndRenderTracing(traceData)
@@ -124,7 +124,7 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 715
         traceData(4) = True
         Me.__PageInspector_BeginRenderTracing(traceData)
-        Me.WriteUTF8ResourceString(__w, 15487, 715, True)
+        Me.WriteUTF8ResourceString(__w, 4529, 302, True)
         traceData = New Object(0) {}
         traceData(0) = __w
         Me.__PageInspector_EndRenderTracing(traceData)
@@ -146,7 +146,7 @@ Partial Public Class admin_systemsettings_default_aspx
         traceData(3) = 2127
         traceData(4) = True
         Me.__PageInspector_BeginRenderTracing(traceData)
-        Me.WriteUTF8ResourceString(__w, 16202, 2127, True)
+        Me.WriteUTF8ResourceString(__w, 4831, 729, True)
         traceData = New Object(0) {}
         traceData(0) = __w
         Me.__PageInspector_EndRenderTracing(traceData)

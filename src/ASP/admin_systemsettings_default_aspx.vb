@@ -275,7 +275,7 @@ Namespace ASP
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/systemsettings/Default.aspx", 2919, 12308, True})
             ' The first 12308 characters of the shared string resource. The second chunk below
             ' starts at offset 12308 and continues directly after this one.
-            Me.WriteUTF8ResourceString(__w, 0, 12308, True)
+            Me.WriteUTF8ResourceString(__w, 0, 2520, True)
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/systemsettings/Default.aspx", 15227, 45, False})
             ' Written unescaped into the script. The surrounding resource text and literal supply
@@ -296,7 +296,7 @@ Namespace ASP
             __w.Write(MobileAccessPermissionsDefault.ClientID)
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/systemsettings/Default.aspx", 15466, 1455, True})
-            Me.WriteUTF8ResourceString(__w, 12308, 1455, True)
+            Me.WriteUTF8ResourceString(__w, 2520, 77, True)
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
         End Sub
 
