@@ -91,7 +91,7 @@ Public Class PageClient
 
     ''' <summary>One column of the settings row, as stored.</summary>
     Public Shared Function Stored(column As String) As String
-        Return Scalar("SELECT """ & column & """::text FROM settings")
+        Return Scalar("SELECT """ & column & """::text FROM ""SystemSettings""")
     End Function
 
     Public Shared Function Scalar(sql As String) As String
