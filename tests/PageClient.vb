@@ -4,6 +4,8 @@ Imports AngleSharp.Html.Dom
 Imports AngleSharp.Html.Parser
 Imports Npgsql
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives the running page as a browser does: a GET, then postbacks that send back every field of
 ''' the form (with __VIEWSTATE and __EVENTVALIDATION) and the button or __EVENTTARGET.
@@ -102,6 +104,11 @@ Public Class PageClient
             End Using
         End Using
     End Function
+
+    ''' <summary>Loads the schema and its first data again, for a test that changes what is stored.</summary>
+    Public Shared Sub ResetDatabase()
+        Execute(IO.File.ReadAllText(IO.Path.Combine(AppContext.BaseDirectory, "../../../../src/App_Data/schema.sql")))
+    End Sub
 
     Public Shared Sub Execute(sql As String)
         Using connection As New NpgsqlConnection(Db)
