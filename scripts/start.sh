@@ -5,12 +5,13 @@ set -e
 cd "$(dirname "$0")/.."
 root=$PWD
 run=$root/build/run
+bash scripts/stop.sh
 bash scripts/build.sh
 mkdir -p $run/nginx
 
-pg_ctlcluster 15 main start 2>/dev/null || true
+pg_ctlcluster 15 main start >/dev/null 2>&1 || true
 su postgres -c "psql -q -v ON_ERROR_STOP=1" <<'SQL'
-DROP DATABASE IF EXISTS systemsettings;
+DROP DATABASE IF EXISTS systemsettings WITH (FORCE);
 DO $$ BEGIN
   IF NOT EXISTS (SELECT 1 FROM pg_roles WHERE rolname = 'systemsettings') THEN
     CREATE ROLE systemsettings LOGIN PASSWORD 'systemsettings';
@@ -18,7 +19,7 @@ DO $$ BEGIN
 END $$;
 CREATE DATABASE systemsettings OWNER systemsettings;
 SQL
-PGPASSWORD=systemsettings psql -q -h 127.0.0.1 -U systemsettings -d systemsettings -v ON_ERROR_STOP=1 -f src/App_Data/schema.sql
+PGPASSWORD=systemsettings PGOPTIONS="-c client_min_messages=warning" psql -q -h 127.0.0.1 -U systemsettings -d systemsettings -v ON_ERROR_STOP=1 -f src/App_Data/schema.sql
 
 export MONO_IOMAP=all
 nohup fastcgi-mono-server4 /applications=/:$root/build/www /socket=tcp:127.0.0.1:9000 \
