@@ -27,4 +27,12 @@ Partial Class admin_systemsettings_default
     ''' </summary>
     Protected Shadows Property ValidateRequestMode As ValidateRequestMode
 
+    ''' <summary>
+    ''' Mono indents a multi-line text box's text with the writer's tabs, which the browser would post
+    ''' back as part of the text; the page is written without indentation.
+    ''' </summary>
+    Protected Overrides Function CreateHtmlTextWriter(tw As IO.TextWriter) As HtmlTextWriter
+        Return New HtmlTextWriter(tw, "")
+    End Function
+
 End Class

@@ -32,7 +32,7 @@ Public Class PageClient
     End Function
 
     ''' <summary>Posts the form back, with the given fields changed, by a button's name or as __EVENTTARGET.</summary>
-    Public Function Post(Optional button As String = Nothing, Optional target As String = Nothing, Optional changes As Dictionary(Of String, String) = Nothing, Optional unchecked As String() = Nothing) As PageClient
+    Public Function Post(Optional button As String = Nothing, Optional target As String = Nothing, Optional changes As Dictionary(Of String, String) = Nothing, Optional unchecked As String() = Nothing, Optional upload As Tuple(Of String, String, Byte()) = Nothing) As PageClient
         Dim fields = FormFields()
         If changes IsNot Nothing Then
             For Each change In changes
@@ -48,6 +48,7 @@ Public Class PageClient
         For Each f In fields
             body.Add(New StringContent(f.Value), f.Key)
         Next
+        If upload IsNot Nothing Then body.Add(New ByteArrayContent(upload.Item3), upload.Item1, upload.Item2)
         Return Load(http.PostAsync(PageUrl, body).Result)
     End Function
 
@@ -94,6 +95,11 @@ Public Class PageClient
     ''' <summary>One column of the settings row, as stored.</summary>
     Public Shared Function Stored(column As String) As String
         Return Scalar("SELECT """ & column & """::text FROM ""SystemSettings""")
+    End Function
+
+    ''' <summary>The whole settings row as JSON, to see that nothing (or only the expected columns) changed.</summary>
+    Public Shared Function Row() As String
+        Return Scalar("SELECT row_to_json(s)::text FROM ""SystemSettings"" s")
     End Function
 
     Public Shared Function Scalar(sql As String) As String
