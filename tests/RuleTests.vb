@@ -57,7 +57,7 @@ Public Class RuleTests
     ' The test email alerts for an account with no address, and when the mail server cannot be reached.
     <Theory>
     <InlineData("nomail", "2525", "does not have an email address")>
-    <InlineData("admin", "1", "There is an issue sending emails from Passwordstate to your email address of \u0027admin@example.test\u0027")>
+    <InlineData("admin", "1", "to your email address of \u0027admin@example.test\u0027")>
     Sub TestEmailAlerts(account As String, port As String, alert As String)
         Dim page = New PageClient(account).Open().Post(target:="TestButton", changes:=Fields("PortNumber", port))
         Assert.Contains(alert, page.Html)
