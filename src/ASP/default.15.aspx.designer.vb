@@ -36,7 +36,7 @@ Partial Public Class admin_systemsettings_default_aspx
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "3.5 MB"
-        __ctrl.Value = "3548"
+        __ctrl.Value = "3584"
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 134058, 54, False)
         Return __ctrl
     End Function
