@@ -58,7 +58,7 @@ Partial Public Class admin_systemsettings_default_aspx
         validator.ID = "RegularExpressionValidator41"
         validator.ControlToValidate = "TOTPDefaultTimeStep"
         validator.Display = ValidatorDisplay.None
-        validator.ValidationExpression = "\b\d+\b"
+        validator.ValidationExpression = "^0*[1-9]\d*$"
         validator.ErrorMessage = "Please enter a positive integer value for the TOTP Time Step setting"
         Me.__PageInspector_SetTraceData(New Object() {validator, Nothing, 231105, 284, False})
         Return validator
