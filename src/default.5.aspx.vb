@@ -22,52 +22,52 @@ Partial Class admin_systemsettings_default
                 ToAddress = Session("EmailAddress")
 
                 'Send an Email. 
-                Dim SMTPServer As New SmtpClient()
-                ' 300000 ms is five minutes, well above the SmtpClient default of 100 seconds.
-                SMTPServer.Timeout = 300000
-                SMTPServer.Host = EmailServer.Text
-                ' PortNumber.Text is converted implicitly. Non-numeric text throws here, and the
-                ' user sees the mail settings alert from the Catch block.
-                SMTPServer.Port = PortNumber.Text
-                If MailTLS.SelectedValue = "True" Then
-                    SMTPServer.EnableSsl = True
-                End If
-
-                If UseMailboxtoSend.SelectedValue = "True" Then
-                    ' Setting UseDefaultCredentials replaces the client's Credentials, so it must
-                    ' come before the NetworkCredential assignment or the credentials would be
-                    ' cleared. When the mailbox option is off, no credentials are set at all.
-                    SMTPServer.UseDefaultCredentials = False
-                    If DomainName.Text <> "" Then
-                        SMTPServer.Credentials = New System.Net.NetworkCredential((DomainName.Text & "\" & UserName.Text), Password.Text)
-                    Else
-                        SMTPServer.Credentials = New System.Net.NetworkCredential(UserName.Text, Password.Text)
+                Using SMTPServer As New SmtpClient()
+                    ' 300000 ms is five minutes, well above the SmtpClient default of 100 seconds.
+                    SMTPServer.Timeout = 300000
+                    SMTPServer.Host = EmailServer.Text
+                    ' PortNumber.Text is converted implicitly. Non-numeric text throws here, and the
+                    ' user sees the mail settings alert from the Catch block.
+                    SMTPServer.Port = PortNumber.Text
+                    If MailTLS.SelectedValue = "True" Then
+                        SMTPServer.EnableSsl = True
                     End If
-                End If
 
-                SMTPServer.DeliveryMethod = SmtpDeliveryMethod.Network
+                    If UseMailboxtoSend.SelectedValue = "True" Then
+                        ' Setting UseDefaultCredentials replaces the client's Credentials, so it must
+                        ' come before the NetworkCredential assignment or the credentials would be
+                        ' cleared. When the mailbox option is off, no credentials are set at all.
+                        SMTPServer.UseDefaultCredentials = False
+                        If DomainName.Text <> "" Then
+                            SMTPServer.Credentials = New System.Net.NetworkCredential((DomainName.Text & "\" & UserName.Text), Password.Text)
+                        Else
+                            SMTPServer.Credentials = New System.Net.NetworkCredential(UserName.Text, Password.Text)
+                        End If
+                    End If
 
-                Dim MailMsg As New MailMessage()
-                MailMsg.To.Clear()
-                MailMsg.IsBodyHtml = True
-                MailMsg.Subject = "Test Email from Passwordstate"
-                BodyOfEMail = "<span style=""font-family: 'verdana','sans-serif'; font-size: 0.8em;"">Test email from Passwordstate.<br><br>"
-                BodyOfEMail += "If you have received this email, but are still not receiving other emails from Passwordstate as expected, you can check the following things:<br><br>"
-                BodyOfEMail += "1. Check to see if there are any 'Email Templates' disabled<br>"
-                BodyOfEMail += "2. Check to see if there are any disabled emails for 'Email Notification Groups'<br>"
-                BodyOfEMail += "3. Check to see if the user has disabled email notifications as per their 'Preferences'<br>"
-                BodyOfEMail += "4. Check with Application Event Log on your web server for any errors.<br><br><br>"
-                BodyOfEMail += "Note: This test does not add records to the QueuedEmail table as per normal operation - it sends directly from the web site. It is the Passwordstate Windows Service which checks for records in the QueuedEmail table once a minute, and sends them if any records are found."
-                BodyOfEMail += "</span>"
-                ' MailAddress throws on an empty or malformed address, so a blank MB_SMTPAddress
-                ' ends in the Catch block.
-                MailMsg.From = New MailAddress(FromAddress)
-                MailMsg.To.Add(New MailAddress(ToAddress))
-                MailMsg.Body = BodyOfEMail
-                SMTPServer.Send(MailMsg)
+                    SMTPServer.DeliveryMethod = SmtpDeliveryMethod.Network
 
-                MailMsg.Dispose()
-                SMTPServer.Dispose()
+                    Using MailMsg As New MailMessage()
+                        MailMsg.To.Clear()
+                        MailMsg.IsBodyHtml = True
+                        MailMsg.Subject = "Test Email from Passwordstate"
+                        BodyOfEMail = "<span style=""font-family: 'verdana','sans-serif'; font-size: 0.8em;"">Test email from Passwordstate.<br><br>"
+                        BodyOfEMail += "If you have received this email, but are still not receiving other emails from Passwordstate as expected, you can check the following things:<br><br>"
+                        BodyOfEMail += "1. Check to see if there are any 'Email Templates' disabled<br>"
+                        BodyOfEMail += "2. Check to see if there are any disabled emails for 'Email Notification Groups'<br>"
+                        BodyOfEMail += "3. Check to see if the user has disabled email notifications as per their 'Preferences'<br>"
+                        BodyOfEMail += "4. Check with Application Event Log on your web server for any errors.<br><br><br>"
+                        BodyOfEMail += "Note: This test does not add records to the QueuedEmail table as per normal operation - it sends directly from the web site. It is the Passwordstate Windows Service which checks for records in the QueuedEmail table once a minute, and sends them if any records are found."
+                        BodyOfEMail += "</span>"
+                        ' MailAddress throws on an empty or malformed address, so a blank MB_SMTPAddress
+                        ' ends in the Catch block.
+                        MailMsg.From = New MailAddress(FromAddress)
+                        MailMsg.To.Add(New MailAddress(ToAddress))
+                        MailMsg.Body = BodyOfEMail
+                        SMTPServer.Send(MailMsg)
+
+                    End Using
+                End Using
 
                 ' This runs client-side after the response. It only gets registered when Send
                 ' returned without throwing.
