@@ -57,14 +57,17 @@ Public Class BrowserTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ValidatorsStopASaveWithABadField()
+    <Theory>
+    <InlineData("Miscellaneous", "InactivityTimeout", "", "-Inactivity Time Out is a required field")>
+    <InlineData("Authentication Options", "TOTPDefaultTimeStep", "0", "-Please enter a positive integer value for the TOTP Time Step setting")>
+    Public Sub ValidatorsStopASaveWithABadField(tabText As String, field As String, value As String, alert As String)
         Using d = Browser()
-            Tab(d, "Miscellaneous")
-            d.FindElement(By.Id("InactivityTimeout")).Clear()
+            Tab(d, tabText)
+            d.FindElement(By.Id(field)).Clear()
+            d.FindElement(By.Id(field)).SendKeys(value)
             d.ExecuteScript("window.notPosted = true")
             d.FindElement(By.Id("SaveButton")).Click()
-            Assert.Equal("-Inactivity Time Out is a required field", AcceptAlert(d).Trim())
+            Assert.Equal(alert, AcceptAlert(d).Trim())
             Assert.Equal(True, d.ExecuteScript("return window.notPosted"))
         End Using
     End Sub

@@ -123,7 +123,9 @@ Public Class JobTests
             "OverrideNewPrivatePasswordListSettings", "True", "ShowBuilNoToAllUsers", "True", "SafeNetUsernameAutoPop", "True",
             "AllowImageChangeLinkingTemplate", "False", "HBOpenPortTimeout", "1500", "HideEmailsInPermalinks", "True", "RADIUSReceiveTimeout", "7",
             "WinAPIAllowed", "False")
-        Dim page = New PageClient().Open().Post(target:=button, changes:=form, unchecked:={"ShowRecentActivityGridTo$0"})
+        Dim opened = New PageClient().Open()
+        form("MaxReportSize") = opened.Document.QuerySelectorAll("#MaxReportSize option").First(Function(o) o.TextContent = "3.5 MB").GetAttribute("value")
+        Dim page = opened.Post(target:=button, changes:=form, unchecked:={"ShowRecentActivityGridTo$0"})
         Assert.Contains("SystemSettingsSaved('" & closes & "');", page.Html)
 
         ' Fields named as their column are stored as posted; these are stored under another name or in another form.
@@ -133,7 +135,7 @@ Public Class JobTests
             "ADSyncSchedule", "13:45", "PolicyAlertOption", "Mandatory", "UserAcceptancePolicy", "<p>New policy</p>", "AutoHidePasswords", "",
             "AutoHidePasswordsComplexity", "11:12:13:14:15", "ShowRecentActivityGridTo", "False:True:True:True:True",
             "HideFieldsRequestAccess", "True:True:False", "EnableCompareScreen", "16", "AllowedIPRanges", "10.1.1.1,10.2.0.0/16",
-            "APIAllowedIPRanges", "172.16.0.1,172.16.0.2", "UsageTrackingCode", "<script>track()</script>"))
+            "APIAllowedIPRanges", "172.16.0.1,172.16.0.2", "UsageTrackingCode", "<script>track()</script>", "MaxReportSize", "3584"))
             If expected.ContainsKey(change.Key) Then expected(change.Key) = change.Value
         Next
         Dim after = JsonSerializer.Deserialize(Of Dictionary(Of String, String))(PageClient.Row())
