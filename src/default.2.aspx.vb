@@ -223,7 +223,7 @@ Partial Class admin_systemsettings_default
     ''' </summary>
     Public Sub QueryPasswordGenerators(ByVal UseSessionVariable As Boolean)
 
-        Dim dt As DataTable = New DataTable()
+        Dim dt As DataTable
         Dim i As Integer = 0
 
         ' The list is cleared first, so calling this again does not duplicate items.
@@ -252,7 +252,7 @@ Partial Class admin_systemsettings_default
         ' With no generators the page goes to the record-not-found page, and FunctionCall records
         ' which page and method failed.
         If (dt.Rows.Count = 0) Then
-            HttpContext.Current.Session("FunctionCall") = ("Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString())
+            HttpContext.Current.Session("FunctionCall") = ("Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name)
             ' False does not end the response, so execution continues and dt.Dispose still runs.
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
@@ -263,7 +263,7 @@ Partial Class admin_systemsettings_default
                 rcbi.ToolTip = CStr(dr("GeneratorDescription"))
                 DefaultPasswordGenerator.Items.Add(rcbi)
 
-                Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+                i += 1
                 i += 1
             Next
         End If

@@ -297,7 +297,7 @@ Partial Class admin_systemsettings_default
         HOTPLookAheadWindowSize.Text = Session("HOTPLookAheadWindowSize")
         HOTPDefaultOTPDigits.Text = Session("HOTPDefaultOTPDigits")
 
-        Dim dt As New DataTable
+        Dim dt As DataTable
         dt = [Passwordstate].SystemSetting.QueryDuoSettings
         ' Each row overwrites the same fields, so the last row wins. With no rows, the Duo fields
         ' keep their current values.
@@ -326,7 +326,6 @@ Partial Class admin_systemsettings_default
             AuthenticationOption.SelectedValue = "1"
         End If
 
-        dt = New DataTable
         dt = [Passwordstate].SystemSetting.QuerySAMLSettings
         ' SAML settings for the standard, mobile and HA logins come from one row. As with Duo, the
         ' last row wins.
@@ -379,7 +378,7 @@ Partial Class admin_systemsettings_default
         ' Redirect is called with endResponse False, so the request is not ended and the rest of
         ' this method still runs. FunctionCall records where the missing record was found.
         If dt.Rows.Count = 0 Then
-            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            Session("FunctionCall") = "Page = " & Me.Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each row As DataRow In dt.Rows
@@ -476,7 +475,6 @@ Partial Class admin_systemsettings_default
             EmergencyAllowedIPRanges.Text = EmergencyAllowedIPRanges.Text.TrimEnd(CChar(vbCr))
         End If
 
-        dt = New DataTable
         PreventAPIKeyQS.SelectedValue = Session("PreventAPIKeyQS")
         AllowPreventAuditing.SelectedValue = Session("AllowPreventAuditing")
         AnonAPIAllowed.SelectedValue = Session("AnonAPIAllowed")

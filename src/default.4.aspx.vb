@@ -95,7 +95,7 @@ Partial Class admin_systemsettings_default
 
             ' Exactly one of the three hide-password strings is filled, and the other two stay
             ' empty. Any other selected value leaves all three empty.
-            Select Case HidePasswordsRadioButton.SelectedValue.ToString()
+            Select Case HidePasswordsRadioButton.SelectedValue
 
                 Case "T"
                     autoHidePasswordsValue = AutoHidePasswords.Text
@@ -323,8 +323,7 @@ Partial Class admin_systemsettings_default
         ' Concatenating a Boolean yields "True" or "False", so the client function receives one of
         ' those literal strings. This script is registered even when ValidateScrambleDetails
         ' returns False and nothing was saved.
-        Dim saveText As String = "SystemSettingsSaved('" & Redirect & "');"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", saveText.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", "SystemSettingsSaved('" & Redirect & "');", True)
     End Sub
 
     Private Function ReplaceNewlines(blockOfText As String, replaceWith As String) As String

@@ -71,8 +71,7 @@ Partial Class admin_systemsettings_default
 
                 ' This runs client-side after the response. It only gets registered when Send
                 ' returned without throwing.
-                Dim scriptKey As String = "TestEmailSettings('Finished');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", scriptKey.ToString, True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", "TestEmailSettings('Finished');", True)
             Else
                 RadAjaxManager1.Alert("Your account in Passwordstate does not have an email address associated with it. Please update your account details on the screen Administration -> Passwordstate Administration -> User Accounts, log off and then back on, and then try again.")
             End If
