@@ -91,7 +91,7 @@ Partial Class admin_systemsettings_default
 
             Dim autoHidePasswordsValue As String = ""
             Dim complexityHidePasswords As String = ""
-            Dim mulitpleLengthHidePasswords As String = ""
+            Dim multipleLengthHidePasswords As String = ""
 
             ' Exactly one of the three hide-password strings is filled, and the other two stay
             ' empty. Any other selected value leaves all three empty.
@@ -100,17 +100,17 @@ Partial Class admin_systemsettings_default
                 Case "T"
                     autoHidePasswordsValue = AutoHidePasswords.Text
                     complexityHidePasswords = ""
-                    mulitpleLengthHidePasswords = ""
+                    multipleLengthHidePasswords = ""
                 Case "C"
                     autoHidePasswordsValue = ""
                     ' Five colon-separated values, ordered from very poor to excellent complexity.
                     complexityHidePasswords = VeryPoorComplexity.Text & ":" & WeakComplexity.Text & ":" & AverageComplexity.Text & ":" & StrongComplexity.Text & ":" & ExcellentComplexity.Text
-                    mulitpleLengthHidePasswords = ""
+                    multipleLengthHidePasswords = ""
                 Case "L"
                     autoHidePasswordsValue = ""
                     complexityHidePasswords = ""
                     ' Three length:hide pairs, for example "8:30:12:60:16:90".
-                    mulitpleLengthHidePasswords = LengthValue1.Text & ":" & HideIn1.Text & ":" & LengthValue2.Text & ":" & HideIn2.Text & ":" & LengthValue3.Text & ":" & HideIn3.Text
+                    multipleLengthHidePasswords = LengthValue1.Text & ":" & HideIn1.Text & ":" & LengthValue2.Text & ":" & HideIn2.Text & ":" & LengthValue3.Text & ":" & HideIn3.Text
             End Select
 
             ' Each Boolean renders as "True" or "False", giving a value such as "True:False:True".
@@ -241,16 +241,16 @@ Partial Class admin_systemsettings_default
             ' The weights 1, 5 and 10 give every combination of the three check boxes a distinct
             ' sum: 0, 1, 5, 6, 10, 11, 15 or 16. For example, items 0 and 2 give 11. Changing a
             ' weight can make two combinations collide.
-            Dim pleaseWaitInt As Integer = 0
+            Dim enableCompareScreenSum As Integer = 0
 
             If EnableCompareScreen.Items(0).Selected Then
-                pleaseWaitInt = pleaseWaitInt + 1
+                enableCompareScreenSum = enableCompareScreenSum + 1
             End If
             If EnableCompareScreen.Items(1).Selected Then
-                pleaseWaitInt = pleaseWaitInt + 5
+                enableCompareScreenSum = enableCompareScreenSum + 5
             End If
             If EnableCompareScreen.Items(2).Selected Then
-                pleaseWaitInt = pleaseWaitInt + 10
+                enableCompareScreenSum = enableCompareScreenSum + 10
             End If
 
             'We are changing to Disable LOD, so we need to check that setting
@@ -284,7 +284,7 @@ Partial Class admin_systemsettings_default
                                                minPinLength, ADSyncAutoAddUsers.SelectedValue, AD_HourRadComboBox.SelectedValue & ":" & AD_MinuteRadComboBox.SelectedValue, UAPComboBox.SelectedValue, RadEditor1.Content,
                                                BadPasswordStrengthIndicator.SelectedValue, UseRegExMatchingBadPasswords.SelectedValue, RestrictUserSearchToCommonGroups.SelectedValue,
                                                CheckForNewUpdates.SelectedValue, ShowNewBuildsTo.SelectedValue, AuthenticationOption.SelectedValue, FailedLoginAttemptsAlert.SelectedValue, AutoClearClipboard.Text, AutoListAdminAccess.SelectedValue,
-                                               ProxyServer.Text, ExportPrivatePasswordLists.SelectedValue, autoHidePasswordsValue, complexityHidePasswords, mulitpleLengthHidePasswords, ExportPasswordsAlert.SelectedValue, showRecentActivityTo,
+                                               ProxyServer.Text, ExportPrivatePasswordLists.SelectedValue, autoHidePasswordsValue, complexityHidePasswords, multipleLengthHidePasswords, ExportPasswordsAlert.SelectedValue, showRecentActivityTo,
                                                modifyOptions, GuestCanCreatePasswords.SelectedValue, SyncADEnabledStatus.SelectedValue, SyncADDeleteStatus.SelectedValue, AllowAuditPurging.SelectedValue, SyncLinkedPasswordDeleteStatus.SelectedValue,
                                                ProxyUserName.Text, ProxyPassword.Text, HACheckForImages.Text, CodePage.SelectedValue, SendAccessRequestsTo.SelectedValue, PasswordMaskingLength.Text, hideFields,
                                                ExcessiveEvents.Text, ExcessiveMinutes.Text, AutoPopManualUserID.SelectedValue, SyslogServer.Text, SyslogServerPort.Text, CopyMoveForViewAccess.SelectedValue, CopyMoveViewAllLists.SelectedValue,
@@ -297,7 +297,7 @@ Partial Class admin_systemsettings_default
                                                AuthAnvilURL.Text, AuthAnvilSiteID.Text, AuthAnvilUsernameAutoPop.SelectedValue, AuthAnvilUsernameReadOnly.SelectedValue, ADNoSecurityGroups.SelectedValue, MaxReportSize.SelectedValue, DelayPasswordResetTasks.Text,
                                                System.Drawing.ColorTranslator.ToHtml(BasePalettePreview.SelectedColor), System.Drawing.ColorTranslator.ToHtml(BackgroundPalettePreview.SelectedColor), AllowDocuments.SelectedValue, DuoIntegrationKey.Text,
                                                DuoSecretKey.Text, DuoAPIHostName.Text, DuoUsernameReadOnly.SelectedValue, DisableFormsPasswordResets.SelectedValue, ShowSelfDestructPassword.SelectedValue, OverrideNewSharedPasswordListSettings.SelectedValue,
-                                               OverrideNewPrivatePasswordListSettings.SelectedValue, RemoteInactivityTimeout.Text, PreventSecAdminPLPermissions.SelectedValue, TrackingCodePosition.SelectedValue, CStr(pleaseWaitInt), CompareScreenPasswordVisibility.SelectedValue,
+                                               OverrideNewPrivatePasswordListSettings.SelectedValue, RemoteInactivityTimeout.Text, PreventSecAdminPLPermissions.SelectedValue, TrackingCodePosition.SelectedValue, CStr(enableCompareScreenSum), CompareScreenPasswordVisibility.SelectedValue,
                                                ShowBuilNoToAllUsers.SelectedValue, AutoSelectLinkTemplate.SelectedValue, ShowManageFolderPermissions.SelectedValue, SecurityGroupSyncPause.Text, ExportSharedPasswordLists.SelectedValue,
                                                ViewCanCreatePasswords.SelectedValue, apiAllowedIPRangeList, HostsAPIKey.Text, PasswordGeneratorAPIKey.Text, ShowAccountTypeLabel.SelectedValue, emergencyAllowedIPRangeList, DeletedPasswordListAlert.SelectedValue,
                                                ShowDomainsLoginScreens.SelectedValue, TwoStepADAuthentication.SelectedValue, SafeNetUsernameAutoPop.SelectedValue, SafeNetUsernameReadOnly.SelectedValue, AllowUnlinkingTemplate.SelectedValue,
