@@ -1,4 +1,0 @@
-Partial Class admin_systemsettings_default
-    Inherits System.Web.UI.Page
-
-End Class
